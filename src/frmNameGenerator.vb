@@ -185,15 +185,15 @@ Public Class frmNameGenerator
             'Put the names in an array, seperated by newline
             NamesArray = strTempNames.Split(seperators)
 
-            ' With five lines, (5 - 1) * Rnd() lies from 0 to under 4 and is rounded to an index
-            ' from 0 to 4.
+            ' With five lines, 5 * Rnd() lies from 0 to under 5 and Int takes an index from 0 to 4,
+            ' each as likely.
             If IsNothing(strTempNames) Then Return Nothing
 
             'Say what random number we are going to use
             Randomize()
 
             'Get a random value
-            Return NamesArray((NamesArray.Length - 1) * Rnd())
+            Return NamesArray(Int(NamesArray.Length * Rnd()))
 
         Catch ex As Exception
 
