@@ -27,7 +27,7 @@ Public Class frmNameGenerator
     Const strNamesScottish As String = "Scottish names"
     Const strNamesSpanish As String = "Spanish names"
     Const strNamesUSA As String = "USA 20th and 21st century"
-    Const strNamesWelsh = "Welsh names"
+    Const strNamesWelsh As String = "Welsh names"
 
     Private Sub frmNameGenerator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -185,14 +185,14 @@ Public Class frmNameGenerator
             'Put the names in an array, seperated by newline
             NamesArray = strTempNames.Split(seperators)
 
-            ' With five lines, 5 * Rnd() lies from 0 to under 5 and Int takes an index from 0 to 4,
-            ' each as likely.
             If IsNothing(strTempNames) Then Return Nothing
 
             'Say what random number we are going to use
             Randomize()
 
             'Get a random value
+            ' With five lines, 5 * Rnd() lies from 0 to under 5 and Int takes an index from 0 to 4,
+            ' each as likely.
             Return NamesArray(Int(NamesArray.Length * Rnd()))
 
         Catch ex As Exception
